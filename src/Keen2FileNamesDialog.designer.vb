@@ -1,0 +1,338 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Keen2FileNamesDialog
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
+        Me.OK_Button = New System.Windows.Forms.Button
+        Me.Cancel_Button = New System.Windows.Forms.Button
+        Me.FinaleTextBox = New System.Windows.Forms.TextBox
+        Me.Label12 = New System.Windows.Forms.Label
+        Me.SavedTextBox = New System.Windows.Forms.TextBox
+        Me.Label11 = New System.Windows.Forms.Label
+        Me.CTLPanelTextBox = New System.Windows.Forms.TextBox
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.ScoresTextBox = New System.Windows.Forms.TextBox
+        Me.PreviewsTextBox = New System.Windows.Forms.TextBox
+        Me.StoryTextBox = New System.Windows.Forms.TextBox
+        Me.EndTextBox = New System.Windows.Forms.TextBox
+        Me.HelpTextBox = New System.Windows.Forms.TextBox
+        Me.EGASpritTextBox = New System.Windows.Forms.TextBox
+        Me.EGALatchTextBox = New System.Windows.Forms.TextBox
+        Me.EGAHeadTextBox = New System.Windows.Forms.TextBox
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.Label8 = New System.Windows.Forms.Label
+        Me.Label7 = New System.Windows.Forms.Label
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TableLayoutPanel1.ColumnCount = 2
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel1.Controls.Add(Me.OK_Button, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.Cancel_Button, 1, 0)
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(31, 295)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 1
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(146, 29)
+        Me.TableLayoutPanel1.TabIndex = 22
+        '
+        'OK_Button
+        '
+        Me.OK_Button.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.OK_Button.Location = New System.Drawing.Point(3, 3)
+        Me.OK_Button.Name = "OK_Button"
+        Me.OK_Button.Size = New System.Drawing.Size(67, 23)
+        Me.OK_Button.TabIndex = 0
+        Me.OK_Button.Text = "OK"
+        '
+        'Cancel_Button
+        '
+        Me.Cancel_Button.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Cancel_Button.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.Cancel_Button.Location = New System.Drawing.Point(76, 3)
+        Me.Cancel_Button.Name = "Cancel_Button"
+        Me.Cancel_Button.Size = New System.Drawing.Size(67, 23)
+        Me.Cancel_Button.TabIndex = 1
+        Me.Cancel_Button.Text = "Cancel"
+        '
+        'FinaleTextBox
+        '
+        Me.FinaleTextBox.Location = New System.Drawing.Point(95, 240)
+        Me.FinaleTextBox.MaxLength = 6
+        Me.FinaleTextBox.Name = "FinaleTextBox"
+        Me.FinaleTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.FinaleTextBox.TabIndex = 19
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Location = New System.Drawing.Point(14, 243)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(47, 13)
+        Me.Label12.TabIndex = 18
+        Me.Label12.Text = "&FINALE:"
+        '
+        'SavedTextBox
+        '
+        Me.SavedTextBox.Location = New System.Drawing.Point(95, 214)
+        Me.SavedTextBox.MaxLength = 5
+        Me.SavedTextBox.Name = "SavedTextBox"
+        Me.SavedTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.SavedTextBox.TabIndex = 17
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Location = New System.Drawing.Point(14, 217)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(46, 13)
+        Me.Label11.TabIndex = 16
+        Me.Label11.Text = "SA&VED:"
+        '
+        'CTLPanelTextBox
+        '
+        Me.CTLPanelTextBox.Location = New System.Drawing.Point(95, 188)
+        Me.CTLPanelTextBox.MaxLength = 8
+        Me.CTLPanelTextBox.Name = "CTLPanelTextBox"
+        Me.CTLPanelTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.CTLPanelTextBox.TabIndex = 15
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.Location = New System.Drawing.Point(14, 191)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(65, 13)
+        Me.Label10.TabIndex = 14
+        Me.Label10.Text = "CTL&PANEL:"
+        '
+        'ScoresTextBox
+        '
+        Me.ScoresTextBox.Location = New System.Drawing.Point(95, 162)
+        Me.ScoresTextBox.MaxLength = 6
+        Me.ScoresTextBox.Name = "ScoresTextBox"
+        Me.ScoresTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.ScoresTextBox.TabIndex = 13
+        '
+        'PreviewsTextBox
+        '
+        Me.PreviewsTextBox.Location = New System.Drawing.Point(95, 266)
+        Me.PreviewsTextBox.MaxLength = 8
+        Me.PreviewsTextBox.Name = "PreviewsTextBox"
+        Me.PreviewsTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.PreviewsTextBox.TabIndex = 21
+        '
+        'StoryTextBox
+        '
+        Me.StoryTextBox.Location = New System.Drawing.Point(95, 136)
+        Me.StoryTextBox.MaxLength = 8
+        Me.StoryTextBox.Name = "StoryTextBox"
+        Me.StoryTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.StoryTextBox.TabIndex = 11
+        '
+        'EndTextBox
+        '
+        Me.EndTextBox.Location = New System.Drawing.Point(95, 110)
+        Me.EndTextBox.MaxLength = 7
+        Me.EndTextBox.Name = "EndTextBox"
+        Me.EndTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.EndTextBox.TabIndex = 9
+        '
+        'HelpTextBox
+        '
+        Me.HelpTextBox.Location = New System.Drawing.Point(95, 84)
+        Me.HelpTextBox.MaxLength = 8
+        Me.HelpTextBox.Name = "HelpTextBox"
+        Me.HelpTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.HelpTextBox.TabIndex = 7
+        '
+        'EGASpritTextBox
+        '
+        Me.EGASpritTextBox.Location = New System.Drawing.Point(95, 58)
+        Me.EGASpritTextBox.Name = "EGASpritTextBox"
+        Me.EGASpritTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.EGASpritTextBox.TabIndex = 5
+        '
+        'EGALatchTextBox
+        '
+        Me.EGALatchTextBox.Location = New System.Drawing.Point(95, 32)
+        Me.EGALatchTextBox.Name = "EGALatchTextBox"
+        Me.EGALatchTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.EGALatchTextBox.TabIndex = 3
+        '
+        'EGAHeadTextBox
+        '
+        Me.EGAHeadTextBox.Location = New System.Drawing.Point(95, 9)
+        Me.EGAHeadTextBox.Name = "EGAHeadTextBox"
+        Me.EGAHeadTextBox.Size = New System.Drawing.Size(100, 20)
+        Me.EGAHeadTextBox.TabIndex = 1
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Location = New System.Drawing.Point(14, 165)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(54, 13)
+        Me.Label9.TabIndex = 12
+        Me.Label9.Text = "S&CORES:"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.Location = New System.Drawing.Point(14, 269)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(67, 13)
+        Me.Label8.TabIndex = 20
+        Me.Label8.Text = "&PREVIEWS:"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(14, 139)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(75, 13)
+        Me.Label7.TabIndex = 10
+        Me.Label7.Text = "STORY&TEXT:"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(15, 113)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(61, 13)
+        Me.Label6.TabIndex = 8
+        Me.Label6.Text = "&ENDTEXT:"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(15, 87)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(66, 13)
+        Me.Label5.TabIndex = 6
+        Me.Label5.Text = "HELPTE&XT:"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(15, 61)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(64, 13)
+        Me.Label4.TabIndex = 4
+        Me.Label4.Text = "EGA&SPRIT:"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(14, 35)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(67, 13)
+        Me.Label3.TabIndex = 2
+        Me.Label3.Text = "EGA&LATCH:"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(14, 9)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(62, 13)
+        Me.Label2.TabIndex = 0
+        Me.Label2.Text = "EGA&HEAD:"
+        '
+        'Keen2FileNamesDialog
+        '
+        Me.AcceptButton = Me.OK_Button
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.CancelButton = Me.Cancel_Button
+        Me.ClientSize = New System.Drawing.Size(208, 339)
+        Me.Controls.Add(Me.FinaleTextBox)
+        Me.Controls.Add(Me.Label12)
+        Me.Controls.Add(Me.SavedTextBox)
+        Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.CTLPanelTextBox)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.ScoresTextBox)
+        Me.Controls.Add(Me.PreviewsTextBox)
+        Me.Controls.Add(Me.StoryTextBox)
+        Me.Controls.Add(Me.EndTextBox)
+        Me.Controls.Add(Me.HelpTextBox)
+        Me.Controls.Add(Me.EGASpritTextBox)
+        Me.Controls.Add(Me.EGALatchTextBox)
+        Me.Controls.Add(Me.EGAHeadTextBox)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label8)
+        Me.Controls.Add(Me.Label7)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.TableLayoutPanel1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "Keen2FileNamesDialog"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "File Names"
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents OK_Button As System.Windows.Forms.Button
+    Friend WithEvents Cancel_Button As System.Windows.Forms.Button
+    Friend WithEvents FinaleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents SavedTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents CTLPanelTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents ScoresTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PreviewsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents StoryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EndTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents HelpTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EGASpritTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EGALatchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EGAHeadTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+End Class
