@@ -74,34 +74,34 @@ Public Class Keen1FinaleDialog3
         ' Text is appended and never replaced, so each OK adds another full #Finale block to the
         ' script.
         Keen1MainForm.MainTextBox.Text &= "#Finale" & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15C24 " & CChar(34) & textf1dialog1 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15C49 " & CChar(34) & textf1dialog2 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15C6C " & CChar(34) & textf1dialog3 & CChar(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15C24 " & Chr(34) & textf1dialog1 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15C49 " & Chr(34) & textf1dialog2 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15C6C " & Chr(34) & textf1dialog3 & Chr(34) & vbCrLf
         ' An extra vbCrLf leaves a blank line between groups of patches in the script.
-        Keen1MainForm.MainTextBox.Text &= "%patch $15C91 " & CChar(34) & textf1dialog4 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15CBD " & CChar(34) & textf1dialog5 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15CD5 " & CChar(34) & textf1dialog6 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15CE9 " & CChar(34) & textf1dialog7 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15CFB " & CChar(34) & textf1dialog8 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D10 " & CChar(34) & textf1dialog9 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D25 " & CChar(34) & textf1dialog10 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D30 " & CChar(34) & textf2dialog1 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D47 " & CChar(34) & textf2dialog2 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D5E " & CChar(34) & textf2dialog3 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D73 " & CChar(34) & textf2dialog4 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D80 " & CChar(34) & textf2dialog5 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D92 " & CChar(34) & textf2dialog6 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15D9C " & CChar(34) & textf2dialog7 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15DB4 " & CChar(34) & textf2dialog8 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15DCA " & CChar(34) & textf2dialog9 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15DE2 " & CChar(34) & textdialog1 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15DF6 " & CChar(34) & textdialog2 & CChar(34) & vbCrLf & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15E07 " & CChar(34) & textdialog3 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15E1E " & CChar(34) & textdialog4 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15E37 " & CChar(34) & textdialog5 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15E4C " & CChar(34) & textdialog6 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15E63 " & CChar(34) & textdialog7 & CChar(34) & vbCrLf
-        Keen1MainForm.MainTextBox.Text &= "%patch $15E72 " & CChar(34) & textdialog8 & CChar(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15C91 " & Chr(34) & textf1dialog4 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15CBD " & Chr(34) & textf1dialog5 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15CD5 " & Chr(34) & textf1dialog6 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15CE9 " & Chr(34) & textf1dialog7 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15CFB " & Chr(34) & textf1dialog8 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D10 " & Chr(34) & textf1dialog9 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D25 " & Chr(34) & textf1dialog10 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D30 " & Chr(34) & textf2dialog1 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D47 " & Chr(34) & textf2dialog2 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D5E " & Chr(34) & textf2dialog3 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D73 " & Chr(34) & textf2dialog4 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D80 " & Chr(34) & textf2dialog5 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D92 " & Chr(34) & textf2dialog6 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15D9C " & Chr(34) & textf2dialog7 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15DB4 " & Chr(34) & textf2dialog8 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15DCA " & Chr(34) & textf2dialog9 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15DE2 " & Chr(34) & textdialog1 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15DF6 " & Chr(34) & textdialog2 & Chr(34) & vbCrLf & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15E07 " & Chr(34) & textdialog3 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15E1E " & Chr(34) & textdialog4 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15E37 " & Chr(34) & textdialog5 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15E4C " & Chr(34) & textdialog6 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15E63 " & Chr(34) & textdialog7 & Chr(34) & vbCrLf
+        Keen1MainForm.MainTextBox.Text &= "%patch $15E72 " & Chr(34) & textdialog8 & Chr(34) & vbCrLf & vbCrLf
 
         ' The caller of ShowDialog can tell a finished edit from a cancel by this result.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK

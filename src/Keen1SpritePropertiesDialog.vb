@@ -62,7 +62,7 @@ Public Class Keen1SpritePropertiesDialog
             spriteAddr2 = "$21BA"
 
         ElseIf sprite = "Ice Cubette (Down/Left)" Then
-            spriteAddr1 = "$2264"
+            spriteAddr1 = "$2228"
             spriteAddr2 = "$2232"
 
         ElseIf sprite = "Keen's Shot" Then

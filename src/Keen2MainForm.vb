@@ -309,10 +309,6 @@ Public Class Keen2MainForm
         End If
     End Sub
 
-    Private Sub LoadingScreenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadingScreenButton.Click
-        keen2LoadingScreenDialog.ShowDialog()
-    End Sub
-
     Private Sub HintButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HintButton.Click
         Keen2HintsDialog.ShowDialog()
     End Sub

@@ -256,10 +256,6 @@ Public Class Keen3MainForm
         End If
     End Sub
 
-    Private Sub LoadingScreenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoadingScreenButton.Click
-        Keen3LoadingScreenDialog.ShowDialog()
-    End Sub
-
     Private Sub MortimerMcMireButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MortimerMcMireButton.Click
         Dim result As DialogResult = Keen3MortimerMcMireDialog1.ShowDialog()
         If result = Windows.Forms.DialogResult.OK Then

@@ -1,0 +1,19 @@
+Public Class AboutTests
+
+    <Fact>
+    Sub AboutShowsTitleAndVersionOfTheProgram()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen4MainForm
+                   Dim about = MyProject.Forms.AboutBox
+                   Dim title = "", version = ""
+                   UI.Click(main, main.AboutToolStripMenuItem, about, Function()
+                                                                        title = about.LabelTitle.Text
+                                                                        version = about.LabelVersion.Text
+                                                                        Return about.OK_Button
+                                                                    End Function)
+                   Assert.Equal("The Neural Stunner", title)
+                   Assert.Equal("Version 1.0.0.0", version)
+               End Sub)
+    End Sub
+
+End Class
