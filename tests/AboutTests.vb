@@ -6,11 +6,11 @@ Public Class AboutTests
                    Dim main = MyProject.Forms.Keen4MainForm
                    Dim about = MyProject.Forms.AboutBox
                    Dim title = "", version = ""
-                   UI.Click(main, main.AboutToolStripMenuItem, about, Function()
-                                                                        title = about.LabelTitle.Text
-                                                                        version = about.LabelVersion.Text
-                                                                        Return about.OK_Button
-                                                                    End Function)
+                   UI.Answer(about, Sub()
+                                        title = about.LabelTitle.Text
+                                        version = about.LabelVersion.Text
+                                    End Sub)
+                   UI.Press(main, main.AboutToolStripMenuItem)
                    Assert.Equal("The Neural Stunner", title)
                    Assert.Equal("Version 1.0.0.0", version)
                End Sub)

@@ -42,17 +42,30 @@ Module UI
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
-    ''' <summary>Shows the main form and clicks one of its buttons; when the dialog it opens is
-    ''' shown, fill types into it and then clicks the button it names.</summary>
-    Sub Click(ByVal main As Form, ByVal button As Object, ByVal dialog As Form, ByVal fill As Func(Of Button))
+    ''' <summary>When the dialog is next shown, fill types into it and then its OK button (or
+    ''' Cancel button) is clicked, as a person would.</summary>
+    Sub Answer(ByVal form As Form, ByVal fill As Action, Optional ByVal ok As Boolean = True)
         Dim shown As EventHandler = Nothing
         shown = Sub(sender, e)
-                    RemoveHandler dialog.Shown, shown
-                    fill().PerformClick()
+                    If Not form.Visible Then Return
+                    RemoveHandler Application.Idle, shown
+                    fill()
+                    If ok Then form.AcceptButton.PerformClick() Else form.CancelButton.PerformClick()
                 End Sub
-        AddHandler dialog.Shown, shown
+        AddHandler Application.Idle, shown
+    End Sub
+
+    ''' <summary>Shows the episode window and clicks one of its buttons or menu items.</summary>
+    Sub Press(ByVal main As Form, ByVal button As Object)
         main.Show()
         button.PerformClick()
+    End Sub
+
+    ''' <summary>Clicks the episode window's button, then types into the dialog it opens and
+    ''' clicks OK.</summary>
+    Sub Ok(ByVal main As Form, ByVal button As Object, ByVal dialog As Form, ByVal fill As Action)
+        Answer(dialog, fill)
+        Press(main, button)
     End Sub
 
 End Module
