@@ -43,8 +43,9 @@ Module UI
     End Sub
 
     ''' <summary>When the dialog is next shown, fill types into it and then its OK button (or
-    ''' Cancel button) is clicked, as a person would.</summary>
-    Sub Answer(ByVal form As Form, ByVal fill As Action, Optional ByVal ok As Boolean = True)
+    ''' Cancel button) is clicked, as a person would. Returns the handler, to remove it when the
+    ''' dialog must not be shown.</summary>
+    Function Answer(ByVal form As Form, ByVal fill As Action, Optional ByVal ok As Boolean = True) As EventHandler
         Dim shown As EventHandler = Nothing
         shown = Sub(sender, e)
                     If Not form.Visible Then Return
@@ -53,7 +54,8 @@ Module UI
                     If ok Then form.AcceptButton.PerformClick() Else form.CancelButton.PerformClick()
                 End Sub
         AddHandler Application.Idle, shown
-    End Sub
+        Return shown
+    End Function
 
     ''' <summary>Shows the episode window and clicks one of its buttons or menu items.</summary>
     Sub Press(ByVal main As Form, ByVal button As Object)
