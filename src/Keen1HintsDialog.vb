@@ -14,14 +14,16 @@ Public Class Keen1HintsDialog
         End If
     End Sub
 
-    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        Dim boxes() As TextBox = {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7}
+    Private Function Boxes() As TextBox()
+        Return New TextBox() {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7}
+    End Function
 
+    Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Keen1MainForm.MainTextBox.Text &= "#Level " & levelNumber & " hint" & vbCrLf
         Keen1MainForm.MainTextBox.Text &= "%level.hint " & levelNumber & vbCrLf
         ' CKPatch reads \, # and % inside the message as an escape, a comment and a command.
         For i As Integer = 0 To lineCount - 1
-            Keen1MainForm.MainTextBox.Text &= boxes(i).Text.Replace("\", "\\").Replace("#", "\#").Replace("%", "\%") & vbCrLf
+            Keen1MainForm.MainTextBox.Text &= Boxes()(i).Text.Replace("\", "\\").Replace("#", "\#").Replace("%", "\%") & vbCrLf
         Next
         Keen1MainForm.MainTextBox.Text &= vbCrLf
 
@@ -44,9 +46,8 @@ Public Class Keen1HintsDialog
             Case Else
                 lineCount = 7
         End Select
-        Dim boxes() As TextBox = {TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, TextBox6, TextBox7}
         For i As Integer = 0 To 6
-            boxes(i).Enabled = i < lineCount
+            Boxes()(i).Enabled = i < lineCount
         Next
     End Sub
 
