@@ -1,4 +1,3 @@
-Imports System.ComponentModel
 Imports System.IO
 
 Public Class Keen1Tests
@@ -215,25 +214,17 @@ Public Class Keen1Tests
     <Fact>
     Sub NewPatchEndAbortAndSave()
         UI.Run(Sub()
-                   Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-                   Directory.CreateDirectory(folder)
-                   Dim before = Environment.CurrentDirectory
-                   Environment.CurrentDirectory = folder
-                   Try
-                       Dim main As New Keen1MainForm()
-                       main.Show()
-                       Assert.Equal("%ext ck1" & vbCrLf & "%version 1.31" & vbCrLf & vbCrLf, main.MainTextBox.Text)
-                       main.EndButton.PerformClick()
-                       main.AbortButton.PerformClick()
-                       Assert.EndsWith(vbCrLf & "%end" & vbCrLf & "%abort" & vbCrLf, main.MainTextBox.Text)
-                       main.SaveFileDialog.FileName = "patch1.pat"
-                       GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.SaveFileDialog, {New CancelEventArgs()})
-                       Assert.StartsWith(main.MainTextBox.Text, File.ReadAllText(Path.Combine(folder, "patch1.pat")))
-                       Assert.Equal("ck1patch patch1.pat", File.ReadAllText(Path.Combine(folder, "go1.bat")).TrimEnd())
-                   Finally
-                       Environment.CurrentDirectory = before
-                       Directory.Delete(folder, True)
-                   End Try
+                   Dim main As New Keen1MainForm()
+                   main.Show()
+                   Assert.Equal("%ext ck1" & vbCrLf & "%version 1.31" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   main.EndButton.PerformClick()
+                   main.AbortButton.PerformClick()
+                   Assert.EndsWith(vbCrLf & "%end" & vbCrLf & "%abort" & vbCrLf, main.MainTextBox.Text)
+                   UI.SaveInTempFolder(main.SaveFileDialog, "patch1.pat",
+                                       Sub(folder)
+                                           Assert.StartsWith(main.MainTextBox.Text, File.ReadAllText(Path.Combine(folder, "patch1.pat")))
+                                           Assert.Equal("ck1patch patch1.pat", File.ReadAllText(Path.Combine(folder, "go1.bat")).TrimEnd())
+                                       End Sub)
                End Sub)
     End Sub
 

@@ -70,4 +70,22 @@ Module UI
         Press(main, button)
     End Sub
 
+    ''' <summary>Confirms the save dialog with this file name, as the user's OK in it would:
+    ''' the dialog raises FileOk. The name is relative to a new, empty working folder, which the
+    ''' body is given and which is removed afterwards.</summary>
+    Sub SaveInTempFolder(ByVal dialog As FileDialog, ByVal name As String, ByVal body As Action(Of String))
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        IO.Directory.CreateDirectory(folder)
+        Dim before = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            dialog.FileName = name
+            GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, {New ComponentModel.CancelEventArgs()})
+            body(folder)
+        Finally
+            Environment.CurrentDirectory = before
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
+
 End Module
