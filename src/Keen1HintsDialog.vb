@@ -22,8 +22,9 @@ Public Class Keen1HintsDialog
         Keen1MainForm.MainTextBox.Text &= "#Level " & levelNumber & " hint" & vbCrLf
         Keen1MainForm.MainTextBox.Text &= "%level.hint " & levelNumber & vbCrLf
         ' CKPatch reads \, # and % inside the message as an escape, a comment and a command.
+        Dim lines() As TextBox = Boxes()
         For i As Integer = 0 To lineCount - 1
-            Keen1MainForm.MainTextBox.Text &= Boxes()(i).Text.Replace("\", "\\").Replace("#", "\#").Replace("%", "\%") & vbCrLf
+            Keen1MainForm.MainTextBox.Text &= lines(i).Text.Replace("\", "\\").Replace("#", "\#").Replace("%", "\%") & vbCrLf
         Next
         Keen1MainForm.MainTextBox.Text &= vbCrLf
 
@@ -46,8 +47,9 @@ Public Class Keen1HintsDialog
             Case Else
                 lineCount = 7
         End Select
+        Dim lines() As TextBox = Boxes()
         For i As Integer = 0 To 6
-            Boxes()(i).Enabled = i < lineCount
+            lines(i).Enabled = i < lineCount
         Next
     End Sub
 
