@@ -11,8 +11,8 @@ Public Class AboutTests
                                         version = about.LabelVersion.Text
                                     End Sub)
                    UI.Press(main, main.AboutToolStripMenuItem)
-                   Assert.Equal("The Neural Stunner", title)
-                   Assert.Equal("Version 1.0.0.0", version)
+                   Assert.Equal(MyProject.Application.Info.Title, title)
+                   Assert.Equal("Version " & MyProject.Application.Info.Version.ToString(), version)
                End Sub)
     End Sub
 
