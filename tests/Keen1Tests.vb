@@ -1,5 +1,3 @@
-Imports System.IO
-
 Public Class Keen1Tests
 
     <Fact>
@@ -212,7 +210,7 @@ Public Class Keen1Tests
     End Sub
 
     <Fact>
-    Sub NewPatchEndAbortAndSave()
+    Sub NewPatchEndAndAbort()
         UI.Run(Sub()
                    Dim main As New Keen1MainForm()
                    main.Show()
@@ -220,11 +218,6 @@ Public Class Keen1Tests
                    main.EndButton.PerformClick()
                    main.AbortButton.PerformClick()
                    Assert.EndsWith(vbCrLf & "%end" & vbCrLf & "%abort" & vbCrLf, main.MainTextBox.Text)
-                   UI.SaveInTempFolder(main.SaveFileDialog, "patch1.pat",
-                                       Sub(folder)
-                                           Assert.StartsWith(main.MainTextBox.Text, File.ReadAllText(Path.Combine(folder, "patch1.pat")))
-                                           Assert.Equal("ck1patch patch1.pat", File.ReadAllText(Path.Combine(folder, "go1.bat")).TrimEnd())
-                                       End Sub)
                End Sub)
     End Sub
 

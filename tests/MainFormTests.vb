@@ -15,19 +15,129 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Sub SaveWritesThePatchAndTheBatchFileBesideIt()
+    Sub EpisodeButtonOpensItsWindowAndClosesTheStartWindow()
         UI.Run(Sub()
-                   Dim main As New Keen4MainForm()
-                   main.Show()
-                   main.MainTextBox.Text &= "%end" & vbCrLf
-                   UI.SaveInTempFolder(main.SaveFileDialog, "patch4.pat",
-                                       Sub(folder)
-                                           Assert.StartsWith(main.MainTextBox.Text, File.ReadAllText(Path.Combine(folder, "patch4.pat")))
-                                           Assert.Equal("ck4patch patch4.pat", File.ReadAllText(Path.Combine(folder, "go4.bat")).TrimEnd())
-                                       End Sub)
-                   ' Once saved, New starts a fresh patch without asking.
+                   MyProject.Forms.Keen1MainForm = Nothing
+                   Dim start = MyProject.Forms.StartForm
+                   start.Show()
+                   start.Keen1Button.PerformClick()
+                   Assert.True(MyProject.Forms.Keen1MainForm.Visible)
+                   Assert.True(start.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub OpenAsksAboutUnsavedTextThenShowsTheFile()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen1MainForm
+                   UI.InTempFolder(Sub(folder)
+                                       Dim pat = Path.Combine(folder, "old.pat")
+                                       File.WriteAllText(pat, "%ext ck1" & vbCrLf & "%end" & vbCrLf)
+                                       UI.Press(main, main.EndButton)
+                                       Dim unsaved = main.MainTextBox.Text
+                                       UI.Reply("Cancel")
+                                       main.OpenToolStripMenuItem.PerformClick()
+                                       Assert.Equal(unsaved, main.MainTextBox.Text)
+                                       UI.Reply("No", pat)
+                                       main.OpenToolStripMenuItem.PerformClick()
+                                       Assert.Equal(File.ReadAllText(pat), main.MainTextBox.Text)
+                                   End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SaveAsWritesThePatchAndTheBatchFileThenSaveRewritesIt()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen1MainForm
+                   UI.InTempFolder(Sub(folder)
+                                       Dim pat = AssertSaveAs(main, main.MainTextBox, main.SaveAsToolStripMenuItem, folder, 1)
+                                       UI.Press(main, main.AbortButton)
+                                       main.SaveToolStripMenuItem.PerformClick()
+                                       Assert.Equal(main.MainTextBox.Text & Environment.NewLine, File.ReadAllText(pat))
+                                   End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub Keen2SaveAsWritesThePatchAndTheBatchFile()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen2MainForm
+                   UI.InTempFolder(Sub(folder) AssertSaveAs(main, main.MainTextBox, main.SaveAsToolStripMenuItem, folder, 2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub Keen3SaveAsWritesThePatchAndTheBatchFile()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen3MainForm
+                   UI.InTempFolder(Sub(folder) AssertSaveAs(main, main.MainTextBox, main.SaveAsToolStripMenuItem, folder, 3))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub Keen4SaveAsWritesThePatchAndThenNewDoesNotAsk()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen4MainForm
+                   UI.InTempFolder(Sub(folder) AssertSaveAs(main, main.MainTextBox, main.SaveAsToolStripMenuItem, folder, 4))
                    main.NewToolStripMenuItem.PerformClick()
                    Assert.Equal("%ext ck4" & vbCrLf & "%version 1.4" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>Save As, answering the save dialog with patchN.pat in the working folder, writes
+    ''' the text box's text and goN.bat, which patches it. Returns the patch's path.</summary>
+    Private Function AssertSaveAs(ByVal main As Form, ByVal box As TextBox, ByVal saveAs As ToolStripItem, ByVal folder As String, ByVal episode As Integer) As String
+        Dim pat = Path.Combine(folder, "patch" & episode & ".pat")
+        UI.Reply(pat)
+        UI.Press(main, saveAs)
+        Assert.Equal(box.Text & Environment.NewLine, File.ReadAllText(pat))
+        Dim bat = File.ReadAllText(Path.Combine(folder, "go" & episode & ".bat")).TrimEnd()
+        Assert.StartsWith("ck" & episode & "patch ", bat)
+        Assert.EndsWith("patch" & episode & ".pat", bat)
+        Return pat
+    End Function
+
+    <Fact>
+    Sub SelectEpisodeWithUnsavedTextCancelKeepsTheWindowAndNoReturnsToTheStart()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen1MainForm
+                   UI.Press(main, main.EndButton)
+                   UI.Reply("Cancel")
+                   main.ReturnToEpisodeSelectionScreenToolStripMenuItem.PerformClick()
+                   Assert.True(main.Visible)
+                   UI.Reply("No")
+                   main.ReturnToEpisodeSelectionScreenToolStripMenuItem.PerformClick()
+                   Assert.True(main.IsDisposed)
+                   Assert.True(MyProject.Forms.StartForm.Visible)
+                   MyProject.Forms.StartForm.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub ExitWithUnsavedTextCancelKeepsTheWindowAndNoClosesIt()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen1MainForm
+                   UI.Press(main, main.EndButton)
+                   UI.Reply("Cancel")
+                   main.ExitToolStripMenuItem.PerformClick()
+                   Assert.True(main.Visible)
+                   UI.Reply("No")
+                   main.ExitToolStripMenuItem.PerformClick()
+                   Assert.True(main.IsDisposed)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub SelectAllCopyAndPasteAppendTheWholeText()
+        UI.Run(Sub()
+                   Dim main = MyProject.Forms.Keen1MainForm
+                   UI.Press(main, main.SelectAllToolStripMenuItem)
+                   Dim text = main.MainTextBox.Text
+                   main.CopyToolStripMenuItem.PerformClick()
+                   Assert.Equal(text, Clipboard.GetText())
+                   main.MainTextBox.Select(text.Length, 0)
+                   main.PasteToolStripMenuItem.PerformClick()
+                   Assert.Equal(text & text, main.MainTextBox.Text)
                End Sub)
     End Sub
 

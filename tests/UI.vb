@@ -15,6 +15,7 @@ Module UI
 
     Private Function StartWorker() As Thread
         Dim t As New Thread(Sub()
+                                AddHandler Application.Idle, AddressOf ReplyWhenShown
                                 For Each item In Work.GetConsumingEnumerable()
                                     item()
                                 Next
@@ -27,6 +28,7 @@ Module UI
 
     Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
+        Replies.Clear()
         Using done As New ManualResetEventSlim()
             Work.Add(Sub()
                          Try
@@ -70,17 +72,45 @@ Module UI
         Press(main, button)
     End Sub
 
-    ''' <summary>Confirms the save dialog with this file name, as the user's OK in it would:
-    ''' the dialog raises FileOk. The name is relative to a new, empty working folder, which the
-    ''' body is given and which is removed afterwards.</summary>
-    Sub SaveInTempFolder(ByVal dialog As FileDialog, ByVal name As String, ByVal body As Action(Of String))
+    Private ReadOnly Replies As New Queue(Of String)
+
+    Private Answered As Form
+
+    ''' <summary>Answers the next prompts and file dialogs, one reply each in order, as a person
+    ''' would: a full path is typed into a file dialog's name box before its Save or Open button
+    ''' is pressed; any other reply is the text of the button to press.</summary>
+    Sub Reply(ByVal ParamArray answers As String())
+        For Each given As String In answers
+            Replies.Enqueue(given)
+        Next
+    End Sub
+
+    Private Sub ReplyWhenShown(ByVal sender As Object, ByVal e As EventArgs)
+        Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault()
+        If box Is Nothing OrElse box Is Answered OrElse Not box.Visible OrElse box.GetType().Assembly IsNot GetType(Form).Assembly Then Return
+        ' A file dialog's window is shown again for the dialog's next use.
+        Answered = box
+        AddHandler box.VisibleChanged, Sub() Answered = Nothing
+        Dim reply = If(Replies.Count = 0, "", Replies.Dequeue())
+        ' One that the test does not expect is cancelled, so that the test fails instead of waiting.
+        Dim button = If(box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = reply), box.CancelButton)
+        If IO.Path.IsPathRooted(reply) Then
+            box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = reply
+            button = box.AcceptButton
+        End If
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Runs the body in a new, empty working folder, which it is given and which is
+    ''' removed afterwards. The save dialogs start in the user's desktop folder, which must be
+    ''' there too.</summary>
+    Sub InTempFolder(ByVal body As Action(Of String))
         Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         Dim before = Environment.CurrentDirectory
         Environment.CurrentDirectory = folder
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Try
-            dialog.FileName = name
-            GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dialog, {New ComponentModel.CancelEventArgs()})
             body(folder)
         Finally
             Environment.CurrentDirectory = before
