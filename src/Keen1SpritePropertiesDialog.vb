@@ -9,6 +9,7 @@ Public Class Keen1SpritePropertiesDialog
     ''' untouched.
     ''' </summary>
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
         Dim sprite As String
         Dim property_ As String
         Dim shot As String

@@ -12,6 +12,7 @@ Public Class Keen1SpriteStrengthsDialog
     ' Flags instead. This might work in Commander Keen 1 (v1.00b). 
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
         ' For Keen I, the strength could be editted by:
         ' making it more dangerous, accurate, or faster.
 

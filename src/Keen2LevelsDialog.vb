@@ -31,10 +31,10 @@ Public Class Keen2LevelsDialog
     End Sub
 
     ''' <summary>
-    ''' Checking either radio button unchecks the other and fires this event, so this one handler
+    ''' Checking either radio button fires this event, so this one handler
     ''' sets visibility for both modes.
     ''' </summary>
-    Private Sub DirectoryRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectoryRadioButton.CheckedChanged
+    Private Sub DirectoryRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectoryRadioButton.CheckedChanged, LevelsRadioButton.CheckedChanged
         If DirectoryRadioButton.Checked Then
             Label1.Visible = True
             Label2.Visible = False

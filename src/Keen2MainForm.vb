@@ -33,14 +33,14 @@ Public Class Keen2MainForm
                             MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
             If result = Windows.Forms.DialogResult.Yes Then
                 If hasSaved = False Then
-                    SaveFileDialog.ShowDialog()
-                    ' The open dialog follows whether or not the save dialog was confirmed.
+                    If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+                    ' The open dialog follows only when the save dialog was confirmed.
                     ' Loading happens in OpenFileDialog_FileOk.
                     OpenFileDialog.ShowDialog()
                 Else
                     Dim mainwriter As New StreamWriter(file)
                     Dim text = MainTextBox.Text
-                    mainwriter.WriteLine(text)
+                    mainwriter.Write(text)
                     mainwriter.Close()
                     hasSaved = True
                     hasChanged = False
@@ -80,7 +80,7 @@ Public Class Keen2MainForm
                 Else
                     Dim mainwriter As New StreamWriter(file)
                     Dim text = MainTextBox.Text
-                    mainwriter.WriteLine(text)
+                    mainwriter.Write(text)
                     mainwriter.Close()
                     hasChanged = False
                     hasSaved = True
@@ -125,9 +125,8 @@ Public Class Keen2MainForm
         Else
             Dim mainwriter As New StreamWriter(file)
             Dim text = MainTextBox.Text
-            ' WriteLine adds a line break after the text, so each save ends the file with one more
-            ' newline than the text box holds.
-            mainwriter.WriteLine(text)
+            ' Write adds no line break, so the file holds exactly what the text box holds.
+            mainwriter.Write(text)
             mainwriter.Close()
             hasChanged = False
             hasSaved = True
@@ -142,7 +141,7 @@ Public Class Keen2MainForm
         file = SaveFileDialog.FileName
         Dim mainwriter As New StreamWriter(file) 'write main text to main patch file
         Dim text = MainTextBox.Text
-        mainwriter.WriteLine(text)
+        mainwriter.Write(text)
         mainwriter.Close()
 
 
@@ -180,7 +179,7 @@ Public Class Keen2MainForm
                             MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
             If result = Windows.Forms.DialogResult.Yes Then
                 If hasSaved = False Then
-                    SaveFileDialog.ShowDialog()
+                    If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
                     MainTextBox.Text = "%ext ck2"
                     MainTextBox.Text &= vbNewLine
                     MainTextBox.Text &= "%version 1.31"
@@ -192,7 +191,7 @@ Public Class Keen2MainForm
                 Else
                     Dim mainwriter As New StreamWriter(file)
                     Dim text = MainTextBox.Text
-                    mainwriter.WriteLine(text)
+                    mainwriter.Write(text)
                     mainwriter.Close()
                     MainTextBox.Text = "%ext ck2"
                     MainTextBox.Text &= vbNewLine
@@ -249,7 +248,7 @@ Public Class Keen2MainForm
                     Else
                         Dim mainwriter As New StreamWriter(file)
                         Dim text = MainTextBox.Text
-                        mainwriter.WriteLine(text)
+                        mainwriter.Write(text)
                         mainwriter.Close()
                         hasChanged = False
                         StartForm.Close()

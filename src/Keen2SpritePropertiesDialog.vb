@@ -4,6 +4,7 @@
 ''' </summary>
 Public Class Keen2SpritePropertiesDialog
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
         Dim Sprite As String = SpriteComboBox.SelectedItem
         Dim Property_ As String = PropertyComboBox.SelectedItem
         Dim Shot As String = ShotComboBox.SelectedItem

@@ -1,6 +1,7 @@
 Public Class Keen2SpriteStrengthsDialog
 
 	Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+		If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
 		Dim Sprite As String = CStr(SpriteComboBox.SelectedItem)
 		Dim Strength As Integer = Convert.ToInt32(StrengthNumericUpDown.Value)
 		Dim ConvStrength As String = ""

@@ -38,8 +38,8 @@ Public Class Keen3LevelsDialog
         Me.Close()
     End Sub
 
-    ' This code is called when the directory selection radiobutton is changed
-    Private Sub DirectoryRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectoryRadioButton.CheckedChanged
+    ' This code is called when either selection radiobutton is changed
+    Private Sub DirectoryRadioButton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DirectoryRadioButton.CheckedChanged, LevelsRadioButton.CheckedChanged
         ' Generate directory interface
         If DirectoryRadioButton.Checked Then
             ' The directory and file name boxes and labels share one spot, so only one set is
@@ -53,7 +53,7 @@ Public Class Keen3LevelsDialog
         End If
         ' Generate levels interface
         If LevelsRadioButton.Checked Then
-            ' Choosing Level unchecks Directory, which raises this same event, so the level layout
+            ' Choosing Level raises this same event too, so the level layout
             ' is set here too.
             Label1.Visible = False
             Label2.Visible = True

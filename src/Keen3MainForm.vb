@@ -21,12 +21,12 @@ Public Class Keen3MainForm
             Dim result As DialogResult = MessageBox.Show("The text in your patch file has changed." & vbCrLf & "Do you want to save the changes?", "The Neural Stunner", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning)
             If result = Windows.Forms.DialogResult.Yes Then
                 If Not hasSaved Then
-                    SaveFileDialog.ShowDialog()
+                    If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
                     OpenFileDialog.ShowDialog()
                 Else
                     Dim writer As New System.IO.StreamWriter(file)
                     Dim curText = MainTextBox.Text
-                    writer.WriteLine(curText)
+                    writer.Write(curText)
                     writer.Close()
                     hasSaved = True
                     hasChanged = False
@@ -59,7 +59,7 @@ Public Class Keen3MainForm
                 Else
                     Dim writer As New System.IO.StreamWriter(file)
                     Dim curText = MainTextBox.Text
-                    writer.WriteLine(curText)
+                    writer.Write(curText)
                     writer.Close()
                     hasChanged = False
                     hasSaved = True
@@ -101,7 +101,7 @@ Public Class Keen3MainForm
         Else
             Dim writer As New System.IO.StreamWriter(file)
             Dim curText = MainTextBox.Text
-            writer.WriteLine(curText)
+            writer.Write(curText)
             writer.Close()
             hasChanged = False
             hasSaved = True
@@ -112,7 +112,7 @@ Public Class Keen3MainForm
         file = SaveFileDialog.FileName
         Dim writer As New System.IO.StreamWriter(file)
         Dim curText = MainTextBox.Text
-        writer.WriteLine(curText)
+        writer.Write(curText)
         writer.Close()
         Dim index As Integer = file.LastIndexOfAny("\") + 1
         Dim directory As String = file.Remove(index)
@@ -138,7 +138,7 @@ Public Class Keen3MainForm
             Dim result As DialogResult = MessageBox.Show("The text in your patch file has changed." & vbCrLf & "Do you want to save the changes?", "The Neural Stunner", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning)
             If result = Windows.Forms.DialogResult.Yes Then
                 If Not hasSaved Then
-                    SaveFileDialog.ShowDialog()
+                    If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
                     MainTextBox.Text = "%ext ck3"
                     MainTextBox.Text &= vbCrLf
                     MainTextBox.Text &= "%version 1.31"
@@ -148,7 +148,7 @@ Public Class Keen3MainForm
                 Else
                     Dim writer As New System.IO.StreamWriter(file)
                     Dim curText = MainTextBox.Text
-                    writer.WriteLine(curText)
+                    writer.Write(curText)
                     writer.Close()
                     MainTextBox.Text = "%ext ck3"
                     MainTextBox.Text &= vbCrLf
@@ -200,7 +200,7 @@ Public Class Keen3MainForm
                     Else
                         Dim writer As New System.IO.StreamWriter(file)
                         Dim curText = MainTextBox.Text
-                        writer.WriteLine(curText)
+                        writer.Write(curText)
                         writer.Close()
                         hasChanged = False
                         StartForm.Close()

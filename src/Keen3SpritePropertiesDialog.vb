@@ -8,6 +8,7 @@ Public Class Keen3SpritePropertiesDialog
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
+        If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
         Dim sprite As String
         Dim properties As String
         Dim propertycode As String
@@ -16,9 +17,8 @@ Public Class Keen3SpritePropertiesDialog
         Dim addresstwo As String
         Dim addresscode As String
 
-        ' SelectedItem is an Object and is converted to String implicitly. If a box has no
-        ' selection, the value is Nothing, no branch below matches, and its fields are written out
-        ' empty.
+        ' SelectedItem is an Object and is converted to String implicitly. With no sprite chosen,
+        ' OK has already returned above and nothing is written.
         sprite = SpriteComboBox.SelectedItem
         properties = PropertyComboBox.SelectedItem
         shot = ShotComboBox.SelectedItem

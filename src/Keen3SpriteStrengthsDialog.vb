@@ -1,6 +1,7 @@
 Public Class Keen3SpriteStrengthsDialog
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
+        If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
         Dim selected As String = CType(SpriteComboBox.SelectedItem, String)
         ' The 1–65535 range of the up-down keeps Hex at no more than four digits, so the padding
         ' and two Remove calls always split exactly two bytes.

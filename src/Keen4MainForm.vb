@@ -59,7 +59,7 @@ Public Class Keen4MainForm
                 If hasSaved = False Then
                     ' ShowDialog blocks until the dialog closes. Any save through FileOk finishes
                     ' before the open dialog appears.
-                    SaveFileDialog.ShowDialog()
+                    If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
                     OpenFileDialog.ShowDialog()
                 Else
                     Dim Obj As Object
@@ -68,7 +68,7 @@ Public Class Keen4MainForm
                     Dim file As StreamWriter
                     file = New StreamWriter(Me.file)
                     Obj = MainTextBox.Text
-                    file.WriteLine(Obj)
+                    file.Write(Obj)
                     file.Close()
                     hasSaved = True
                     hasChanged = False
@@ -103,7 +103,7 @@ Public Class Keen4MainForm
                     Dim file As StreamWriter
                     file = New StreamWriter(Me.file)
                     Obj = MainTextBox.Text
-                    file.WriteLine(Obj)
+                    file.Write(Obj)
                     file.Close()
                     hasChanged = False
                     hasSaved = True
@@ -146,7 +146,7 @@ Public Class Keen4MainForm
             Dim file As StreamWriter
             file = New StreamWriter(Me.file)
             Obj = MainTextBox.Text
-            file.WriteLine(Obj)
+            file.Write(Obj)
             file.Close()
             hasChanged = False
             hasSaved = True
@@ -160,11 +160,11 @@ Public Class Keen4MainForm
     Private Sub SaveFileDialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog.FileOk
         Me.file = SaveFileDialog.FileName
         Dim file As StreamWriter
-        ' StreamWriter replaces any existing file. WriteLine adds one line break after the text.
+        ' StreamWriter replaces any existing file, which then holds exactly the text box's text.
         file = New StreamWriter(Me.file)
         Dim Obj As Object
         Obj = MainTextBox.Text
-        file.WriteLine(Obj)
+        file.Write(Obj)
         file.Close()
         Dim path As String
         Dim fileName As String
@@ -201,7 +201,7 @@ Public Class Keen4MainForm
                                                          "The Neural Stunner", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation)
             If result = Windows.Forms.DialogResult.Yes Then
                 If hasSaved = False Then
-                    SaveFileDialog.ShowDialog()
+                    If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
                     ' The header is written after the save dialog closes, so the old text is saved
                     ' first. hasSaved goes back to False so the new patch asks for its own path.
                     MainTextBox.Text = "%ext ck4"
@@ -215,7 +215,7 @@ Public Class Keen4MainForm
                     Dim file As StreamWriter
                     file = New StreamWriter(Me.file)
                     Obj = MainTextBox.Text
-                    file.WriteLine(Obj)
+                    file.Write(Obj)
                     file.Close()
                     MainTextBox.Text = "%ext ck4"
                     MainTextBox.Text &= vbNewLine
@@ -278,7 +278,7 @@ Public Class Keen4MainForm
                         Dim file As StreamWriter
                         file = New StreamWriter(Me.file)
                         Obj = MainTextBox.Text
-                        file.WriteLine(Obj)
+                        file.Write(Obj)
                         file.Close()
                         hasChanged = False
                         StartForm.Close()

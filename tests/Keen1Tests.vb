@@ -73,12 +73,16 @@ Public Class Keen1Tests
     Sub LevelsWritesTheChosenMode()
         UI.Run(Sub()
                    Dim main = MyProject.Forms.Keen1MainForm, dialog = MyProject.Forms.Keen1LevelsDialog
+                   Dim levelsShown As Boolean
                    UI.Ok(main, main.LevelsButton, dialog, Sub()
+                                                              dialog.DirectoryRadioButton.Checked = False
                                                               dialog.LevelsRadioButton.Checked = True
+                                                              levelsShown = dialog.LevelsTextBox.Visible And Not dialog.DirectoryTextBox.Visible
                                                               dialog.LevelsTextBox.Text = "level02"
                                                               dialog.NumberTextBox.Text = "2"
                                                           End Sub)
                    Assert.EndsWith("#Level 2" & vbCrLf & "%level.file 2 level02.ck1" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   Assert.True(levelsShown)
                End Sub)
     End Sub
 
@@ -108,6 +112,10 @@ Public Class Keen1Tests
                    Assert.Contains("#Ice Cubette (Down/Left) properties" & vbCrLf & "%patch $2228 $0C $00 #Do nothing (Ice Cubette)" & vbCrLf & "%patch $2232 ", main.MainTextBox.Text)
                    UI.Ok(main, main.SpritePropertiesButton, dialog, Sub() dialog.SpriteComboBox.SelectedItem = "Ice Cubette (Up/Left)")
                    Assert.Contains("#Ice Cubette (Up/Left) properties" & vbCrLf & "%patch $2264 $0C $00 #Do nothing (Ice Cubette)" & vbCrLf & "%patch $226E ", main.MainTextBox.Text)
+                   MyProject.Forms.Keen1SpritePropertiesDialog = Nothing
+                   Dim written = main.MainTextBox.Text
+                   UI.OkUnchosen(main, main.SpritePropertiesButton, MyProject.Forms.Keen1SpritePropertiesDialog)
+                   Assert.Equal(written, main.MainTextBox.Text)
                End Sub)
     End Sub
 
@@ -120,6 +128,10 @@ Public Class Keen1Tests
                                                                        dialog.StrengthNumericUpDown.Value = 300
                                                                    End Sub)
                    Assert.EndsWith("#Vorticon Guard strength - 300" & vbCrLf & "%patch $180D $2B $01" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   MyProject.Forms.Keen1SpriteStrengthsDialog = Nothing
+                   Dim written = main.MainTextBox.Text
+                   UI.OkUnchosen(main, main.SpriteStrengthsButton, MyProject.Forms.Keen1SpriteStrengthsDialog)
+                   Assert.Equal(written, main.MainTextBox.Text)
                End Sub)
     End Sub
 

@@ -93,6 +93,10 @@ Public Class Keen2Tests
                    UI.Ok(main, main.SpritePropertiesButton, dialog, Sub() dialog.SpriteComboBox.SelectedItem = "Scrub")
                    Assert.EndsWith("#Scrub properties" & vbCrLf & "%patch $3D1B $05 $00 #Push Keen, can be stood on (Scrub)" & vbCrLf &
                                    "%patch $3D43 $07 $45 #Create shot Scrub (Scrub)" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   MyProject.Forms.Keen2SpritePropertiesDialog = Nothing
+                   Dim written = main.MainTextBox.Text
+                   UI.OkUnchosen(main, main.SpritePropertiesButton, MyProject.Forms.Keen2SpritePropertiesDialog)
+                   Assert.Equal(written, main.MainTextBox.Text)
                End Sub)
     End Sub
 
@@ -105,6 +109,10 @@ Public Class Keen2Tests
                                                                        dialog.StrengthNumericUpDown.Value = 300
                                                                    End Sub)
                    Assert.EndsWith("#Vorticon Elite strength - 300" & vbCrLf & "%patch $3CE6 $2B $01" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   MyProject.Forms.Keen2SpriteStrengthsDialog = Nothing
+                   Dim written = main.MainTextBox.Text
+                   UI.OkUnchosen(main, main.SpriteStrengthsButton, MyProject.Forms.Keen2SpriteStrengthsDialog)
+                   Assert.Equal(written, main.MainTextBox.Text)
                End Sub)
     End Sub
 
@@ -163,12 +171,16 @@ Public Class Keen2Tests
                                                               dialog.DirectoryTextBox.Text = "maps"
                                                           End Sub)
                    Assert.EndsWith("#Level Directory" & vbCrLf & "%level.dir maps" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   Dim levelsShown As Boolean
                    UI.Ok(main, main.LevelsButton, dialog, Sub()
+                                                              dialog.DirectoryRadioButton.Checked = False
                                                               dialog.LevelsRadioButton.Checked = True
+                                                              levelsShown = dialog.LevelsTextBox.Visible And Not dialog.DirectoryTextBox.Visible
                                                               dialog.LevelsTextBox.Text = "level05"
                                                               dialog.NumberTextBox.Text = "5"
                                                           End Sub)
                    Assert.EndsWith("#Level 5" & vbCrLf & "%level.file 5 level05.ck2" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   Assert.True(levelsShown)
                End Sub)
     End Sub
 

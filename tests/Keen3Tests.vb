@@ -46,12 +46,16 @@ Public Class Keen3Tests
                                                                     patchfile.FileTextBox.Text = "c.bin"
                                                                 End Sub)
                    Assert.EndsWith("%patchfile $300 c.bin" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   Dim levelsShown As Boolean
                    UI.Ok(main, main.LevelsButton, levels, Sub()
+                                                              levels.DirectoryRadioButton.Checked = False
                                                               levels.LevelsRadioButton.Checked = True
+                                                              levelsShown = levels.LevelsTextBox.Visible And Not levels.DirectoryTextBox.Visible
                                                               levels.LevelsTextBox.Text = "level07"
                                                               levels.NumberTextBox.Text = "7"
                                                           End Sub)
                    Assert.EndsWith("#Level 7" & vbCrLf & "%level.file 7 level07.ck3" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   Assert.True(levelsShown)
                End Sub)
     End Sub
 
@@ -81,6 +85,10 @@ Public Class Keen3Tests
                    Assert.Contains("#Meep properties" & vbCrLf & "%patch $3D51 ", main.MainTextBox.Text)
                    Assert.Contains(" #Push Keen (Meep)" & vbCrLf & "%patch $3D7F ", main.MainTextBox.Text)
                    Assert.EndsWith(" #Spawn dead Meep (Meep)" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   MyProject.Forms.Keen3SpritePropertiesDialog = Nothing
+                   Dim written = main.MainTextBox.Text
+                   UI.OkUnchosen(main, main.SpritePropertiesButton, MyProject.Forms.Keen3SpritePropertiesDialog)
+                   Assert.Equal(written, main.MainTextBox.Text)
                End Sub)
     End Sub
 
@@ -93,6 +101,10 @@ Public Class Keen3Tests
                                                                        dialog.StrengthNumericUpDown.Value = 300
                                                                    End Sub)
                    Assert.EndsWith("#Meep strength - 300" & vbCrLf & "%patch $3D84 $2C $01" & vbCrLf & vbCrLf, main.MainTextBox.Text)
+                   MyProject.Forms.Keen3SpriteStrengthsDialog = Nothing
+                   Dim written = main.MainTextBox.Text
+                   UI.OkUnchosen(main, main.SpriteStrengthsButton, MyProject.Forms.Keen3SpriteStrengthsDialog)
+                   Assert.Equal(written, main.MainTextBox.Text)
                End Sub)
     End Sub
 

@@ -45,6 +45,32 @@ Public Class MainFormTests
                End Sub)
     End Sub
 
+    ''' <summary>On a new patch with unsaved text, New and then Open are answered Yes (save first)
+    ''' and the save dialog is cancelled: the text stays, and no file is opened.</summary>
+    <Fact>
+    Sub NewAndOpenKeepUnsavedTextWhenItsSaveIsCancelled()
+        For Each make In New Func(Of Form)() {Function() New Keen1MainForm(), Function() New Keen2MainForm(), Function() New Keen3MainForm(),
+                                              Function() New Keen4MainForm(), Function() New Keen5MainForm(), Function() New Keen6MainForm()}
+            UI.Run(Sub()
+                       Dim main = make()
+                       Dim box = main.Controls.Find("MainTextBox", True)(0)
+                       Dim fileMenu = DirectCast(main.Controls.OfType(Of MenuStrip)().First().Items(0), ToolStripMenuItem).DropDownItems
+                       UI.InTempFolder(Sub(folder)
+                                           Dim pat = Path.Combine(folder, "old.pat")
+                                           File.WriteAllText(pat, "%end" & vbCrLf)
+                                           UI.Press(main, main.Controls.Find("EndButton", True)(0))
+                                           Dim unsaved = box.Text
+                                           UI.Reply("Yes", "Cancel")
+                                           fileMenu("NewToolStripMenuItem").PerformClick()
+                                           Assert.Equal(unsaved, box.Text)
+                                           UI.Reply("Yes", "Cancel", pat)
+                                           fileMenu("OpenToolStripMenuItem").PerformClick()
+                                           Assert.Equal(unsaved, box.Text)
+                                       End Sub)
+                   End Sub)
+        Next
+    End Sub
+
     <Fact>
     Sub SaveAsWritesThePatchAndTheBatchFileThenSaveRewritesIt()
         UI.Run(Sub()
@@ -53,7 +79,7 @@ Public Class MainFormTests
                                        Dim pat = AssertSaveAs(main, main.MainTextBox, main.SaveAsToolStripMenuItem, folder, 1)
                                        UI.Press(main, main.AbortButton)
                                        main.SaveToolStripMenuItem.PerformClick()
-                                       Assert.Equal(main.MainTextBox.Text & Environment.NewLine, File.ReadAllText(pat))
+                                       Assert.Equal(main.MainTextBox.Text, File.ReadAllText(pat))
                                    End Sub)
                End Sub)
     End Sub
@@ -90,7 +116,7 @@ Public Class MainFormTests
         Dim pat = Path.Combine(folder, "patch" & episode & ".pat")
         UI.Reply(pat)
         UI.Press(main, saveAs)
-        Assert.Equal(box.Text & Environment.NewLine, File.ReadAllText(pat))
+        Assert.Equal(box.Text, File.ReadAllText(pat))
         Dim bat = File.ReadAllText(Path.Combine(folder, "go" & episode & ".bat")).TrimEnd()
         Assert.StartsWith("ck" & episode & "patch ", bat)
         Assert.EndsWith("patch" & episode & ".pat", bat)

@@ -72,6 +72,13 @@ Module UI
         Press(main, button)
     End Sub
 
+    ''' <summary>Clicks the episode window's button, then OK in the dialog it opens before
+    ''' anything is chosen; a dialog still open after that is cancelled.</summary>
+    Sub OkUnchosen(ByVal main As Form, ByVal button As Object, ByVal dialog As Form)
+        Answer(dialog, Sub() dialog.AcceptButton.PerformClick(), False)
+        Press(main, button)
+    End Sub
+
     Private ReadOnly Replies As New Queue(Of String)
 
     Private Answered As Form
