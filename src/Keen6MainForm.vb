@@ -202,7 +202,7 @@ Public Class Keen6MainForm
             If result = Windows.Forms.DialogResult.Yes Then
                 If hasSaved = False Then
                     If SaveFileDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
-                    ' The header is written after the save dialog closes, so the old text is saved
+                    ' The header is written once the save dialog is confirmed, so the old text is saved
                     ' first. hasSaved goes back to False so the new patch asks for its own path.
                     MainTextBox.Text = "%ext ck6"
                     MainTextBox.Text &= vbNewLine
