@@ -12,7 +12,7 @@ Public Class Keen2MainForm
     ''' <summary>
     ''' New patches start with the "%ext ck2" and "%version 1.31" header lines and a blank line.
     ''' </summary>
-    Private Sub Keen1Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub Keen2Main_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         MainTextBox.Text = "%ext ck2"
         MainTextBox.Text &= vbNewLine
         MainTextBox.Text &= "%version 1.31"
@@ -232,7 +232,7 @@ Public Class Keen2MainForm
     ''' quit is set by the episode-selection handler so this prompt is skipped there. Answering No
     ''' lets the form close without writing anything.
     ''' </summary>
-    Private Sub Keen1Main_Closing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Keen2Main_Closing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         If quit = False Then
             If hasChanged = True Then
                 Dim result As DialogResult = MessageBox.Show("The text in your patch file has changed." _
@@ -289,7 +289,7 @@ Public Class Keen2MainForm
         Keen2OrderingInfoDialog.ShowDialog()
     End Sub
 
-    Private Sub HighScoreButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HighScoresButton.Click
+    Private Sub HighScoresButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HighScoresButton.Click
         Keen2HighScoresDialog.ShowDialog()
     End Sub
 
@@ -312,7 +312,7 @@ Public Class Keen2MainForm
         Keen2HintsDialog.ShowDialog()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndButton.Click
+    Private Sub EndButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndButton.Click
         ' Appended at the end of the text, not at the cursor.
         MainTextBox.Text &= "%end" & vbNewLine
     End Sub

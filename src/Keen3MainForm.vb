@@ -241,7 +241,7 @@ Public Class Keen3MainForm
         End If
     End Sub
 
-    Private Sub HighScoreButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HighScoresButton.Click
+    Private Sub HighScoresButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HighScoresButton.Click
         Keen3HighScoresDialog.ShowDialog()
     End Sub
 
@@ -266,7 +266,7 @@ Public Class Keen3MainForm
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndButton.Click
+    Private Sub EndButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndButton.Click
         MainTextBox.Text &= "%end" & vbCrLf
     End Sub
 

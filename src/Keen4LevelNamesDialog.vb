@@ -46,7 +46,7 @@ Public Class Keen4LevelNamesDialog
     ''' Width per level: 15 for 0-2, 5-10 and 15-17; 31 for 3, 4, 11, 12, 14 and 18; 47 for 13. Text
     ''' in hidden boxes is kept but ignored on OK.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox.SelectedIndexChanged
+    Private Sub ComboBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox.SelectedIndexChanged
 
         ' Matches on the exact item text set in the designer. Renaming an item leaves its level
         ' unhandled.
