@@ -39,8 +39,7 @@ Public Class Keen2MainForm
                     OpenFileDialog.ShowDialog()
                 Else
                     Dim mainwriter As New StreamWriter(file)
-                    Dim text = MainTextBox.Text
-                    mainwriter.Write(text)
+                    mainwriter.Write(MainTextBox.Text)
                     mainwriter.Close()
                     hasSaved = True
                     hasChanged = False
@@ -79,8 +78,7 @@ Public Class Keen2MainForm
                     Close()
                 Else
                     Dim mainwriter As New StreamWriter(file)
-                    Dim text = MainTextBox.Text
-                    mainwriter.Write(text)
+                    mainwriter.Write(MainTextBox.Text)
                     mainwriter.Close()
                     hasChanged = False
                     hasSaved = True
@@ -124,9 +122,8 @@ Public Class Keen2MainForm
             SaveFileDialog.ShowDialog()
         Else
             Dim mainwriter As New StreamWriter(file)
-            Dim text = MainTextBox.Text
             ' Write adds no line break, so the file holds exactly what the text box holds.
-            mainwriter.Write(text)
+            mainwriter.Write(MainTextBox.Text)
             mainwriter.Close()
             hasChanged = False
             hasSaved = True
@@ -140,22 +137,21 @@ Public Class Keen2MainForm
     Private Sub SaveFileDialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog.FileOk
         file = SaveFileDialog.FileName
         Dim mainwriter As New StreamWriter(file) 'write main text to main patch file
-        Dim text = MainTextBox.Text
-        mainwriter.Write(text)
+        mainwriter.Write(MainTextBox.Text)
         mainwriter.Close()
 
 
-        ' Splits the saved path at its last backslash. For "C:\mods\patch2.pat", last is 8, file1
-        ' is "C:\mods\" and file2 is "patch2.pat", so "C:\mods\go2.bat" gets the line "ck2patch
-        ' patch2.pat". With no backslash, last is 0, file1 is empty and go2.bat is written
-        ' relative to the current directory.
+        ' Splits the saved path at its last backslash. For "C:\mods\patch2.pat", last is 8, path is
+        ' "C:\mods\" and fileName is "patch2.pat", so "C:\mods\go2.bat" gets the line "ck2patch
+        ' patch2.pat". With no backslash, last is 0, path is empty and go2.bat is written relative
+        ' to the current directory.
         Dim last = file.LastIndexOfAny("\") + 1 'write the batch file
-        Dim file1 As String = file.Remove(last)
-        Dim file2 As String = file.Remove(0, last)
-        file1 &= "go2.bat"
-        Dim idwriter As New StreamWriter(file1)
-        idwriter.WriteLine("ck2patch " + file2)
-        idwriter.Close()
+        Dim path As String = file.Remove(last)
+        Dim fileName As String = file.Remove(0, last)
+        path &= "go2.bat"
+        Dim batWriter As New StreamWriter(path)
+        batWriter.WriteLine("ck2patch " + fileName)
+        batWriter.Close()
         hasChanged = False
         hasSaved = True
     End Sub
@@ -190,8 +186,7 @@ Public Class Keen2MainForm
                     hasSaved = False
                 Else
                     Dim mainwriter As New StreamWriter(file)
-                    Dim text = MainTextBox.Text
-                    mainwriter.Write(text)
+                    mainwriter.Write(MainTextBox.Text)
                     mainwriter.Close()
                     MainTextBox.Text = "%ext ck2"
                     MainTextBox.Text &= vbNewLine
@@ -221,8 +216,7 @@ Public Class Keen2MainForm
 
     Private Sub OpenFileDialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog.FileOk
         file = OpenFileDialog.FileName
-        Dim myString As String = My.Computer.FileSystem.ReadAllText(file)
-        MainTextBox.Text = (myString)
+        MainTextBox.Text = My.Computer.FileSystem.ReadAllText(file)
         ' Must come after the text is loaded, because the assignment raises TextChanged.
         hasChanged = False
         hasSaved = True
@@ -242,13 +236,12 @@ Public Class Keen2MainForm
                     If hasSaved = False Then
                         ' An OK result means SaveFileDialog_FileOk has already written the file,
                         ' so only StartForm is closed here.
-                        Dim dialogresult As DialogResult = SaveFileDialog.ShowDialog()
-                        If dialogresult = Windows.Forms.DialogResult.OK Then StartForm.Close()
-                        If dialogresult = Windows.Forms.DialogResult.Cancel Then e.Cancel = True
+                        Dim result2 As DialogResult = SaveFileDialog.ShowDialog()
+                        If result2 = Windows.Forms.DialogResult.OK Then StartForm.Close()
+                        If result2 = Windows.Forms.DialogResult.Cancel Then e.Cancel = True
                     Else
                         Dim mainwriter As New StreamWriter(file)
-                        Dim text = MainTextBox.Text
-                        mainwriter.Write(text)
+                        mainwriter.Write(MainTextBox.Text)
                         mainwriter.Close()
                         hasChanged = False
                         StartForm.Close()

@@ -25,8 +25,7 @@ Public Class Keen3MainForm
                     OpenFileDialog.ShowDialog()
                 Else
                     Dim writer As New System.IO.StreamWriter(file)
-                    Dim curText = MainTextBox.Text
-                    writer.Write(curText)
+                    writer.Write(MainTextBox.Text)
                     writer.Close()
                     hasSaved = True
                     hasChanged = False
@@ -58,8 +57,7 @@ Public Class Keen3MainForm
                     Close()
                 Else
                     Dim writer As New System.IO.StreamWriter(file)
-                    Dim curText = MainTextBox.Text
-                    writer.Write(curText)
+                    writer.Write(MainTextBox.Text)
                     writer.Close()
                     hasChanged = False
                     hasSaved = True
@@ -100,8 +98,7 @@ Public Class Keen3MainForm
             SaveFileDialog.ShowDialog()
         Else
             Dim writer As New System.IO.StreamWriter(file)
-            Dim curText = MainTextBox.Text
-            writer.Write(curText)
+            writer.Write(MainTextBox.Text)
             writer.Close()
             hasChanged = False
             hasSaved = True
@@ -111,16 +108,15 @@ Public Class Keen3MainForm
     Private Sub SaveFileDialog_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog.FileOk
         file = SaveFileDialog.FileName
         Dim writer As New System.IO.StreamWriter(file)
-        Dim curText = MainTextBox.Text
-        writer.Write(curText)
+        writer.Write(MainTextBox.Text)
         writer.Close()
         Dim index As Integer = file.LastIndexOfAny("\") + 1
         Dim directory As String = file.Remove(index)
         Dim name As String = file.Remove(0, index)
         directory &= "go3.bat"
-        Dim writer2 As New System.IO.StreamWriter(directory)
-        writer2.WriteLine("ck3patch " & name)
-        writer2.Close()
+        Dim batWriter As New System.IO.StreamWriter(directory)
+        batWriter.WriteLine("ck3patch " & name)
+        batWriter.Close()
         hasChanged = False
         hasSaved = True
     End Sub
@@ -147,8 +143,7 @@ Public Class Keen3MainForm
                     hasSaved = False
                 Else
                     Dim writer As New System.IO.StreamWriter(file)
-                    Dim curText = MainTextBox.Text
-                    writer.Write(curText)
+                    writer.Write(MainTextBox.Text)
                     writer.Close()
                     MainTextBox.Text = "%ext ck3"
                     MainTextBox.Text &= vbCrLf
@@ -177,8 +172,7 @@ Public Class Keen3MainForm
 
     Private Sub OpenFileDialog_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog.FileOk
         file = OpenFileDialog.FileName
-        Dim s As String = My.Computer.FileSystem.ReadAllText(file)
-        MainTextBox.Text = s
+        MainTextBox.Text = My.Computer.FileSystem.ReadAllText(file)
         hasChanged = False
         hasSaved = True
     End Sub
@@ -199,8 +193,7 @@ Public Class Keen3MainForm
                         End If
                     Else
                         Dim writer As New System.IO.StreamWriter(file)
-                        Dim curText = MainTextBox.Text
-                        writer.Write(curText)
+                        writer.Write(MainTextBox.Text)
                         writer.Close()
                         hasChanged = False
                         StartForm.Close()
