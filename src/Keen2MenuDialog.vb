@@ -17,7 +17,7 @@ Public Class Keen2MenuDialog
         RestartDemo = RestartDemoTextBox.Text
         Arrows = ArrowsTextBox.Text
 
-        Dim LAAAARGE As String = String.Empty
+        Dim ArrowsExtension As String = String.Empty
 
 
         ' Whitespace-only text is not empty, so it is kept instead of replaced by the default.
@@ -53,8 +53,8 @@ Public Class Keen2MenuDialog
         ' characters because the box's MaxLength is 14. For example, "Use the arrows" becomes "Use
         ' the " and "arrows".
         If Arrows.Length > 8 Then
-            LAAAARGE = Arrows.Remove(0, 8)
-            LAAAARGE = LAAAARGE.PadRight(6)
+            ArrowsExtension = Arrows.Remove(0, 8)
+            ArrowsExtension = ArrowsExtension.PadRight(6)
             Arrows = Arrows.Remove(8)
         End If
 
@@ -82,8 +82,8 @@ Public Class Keen2MenuDialog
         Keen2MainForm.MainTextBox.Text &= "%patch $1A705 """ & OrderingInfo & """" & vbCrLf
         Keen2MainForm.MainTextBox.Text &= "%patch $1A717 """ & Previews & """" & vbCrLf
         Keen2MainForm.MainTextBox.Text &= "%patch $1A725 """ & RestartDemo & """" & vbCrLf
-        If LAAAARGE <> String.Empty Then
-            Keen2MainForm.MainTextBox.Text &= "%patch $1A734 """ & Arrows & """ $00 """ & LAAAARGE & """" & vbCrLf & vbCrLf
+        If ArrowsExtension <> String.Empty Then
+            Keen2MainForm.MainTextBox.Text &= "%patch $1A734 """ & Arrows & """ $00 """ & ArrowsExtension & """" & vbCrLf & vbCrLf
         Else
             ' With no overflow, six spaces still fill the slot after the $00 byte.
             Keen2MainForm.MainTextBox.Text &= "%patch $1A734 """ & Arrows & """ $00 ""      """ & vbCrLf & vbCrLf

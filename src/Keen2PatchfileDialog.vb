@@ -6,7 +6,7 @@ Public Class Keen2PatchfileDialog
 
         ' Two CR-LF pairs end the directive and leave a blank line; offset 1A2B with file A.BIN
         ' gives "%patchfile $1A2B A.BIN".
-        Keen2MainForm.MainTextBox.Text &= "%patchfile $" & OffsetString & " " & FileNameString & ChrW(13) & ChrW(10) & ChrW(13) & ChrW(10)
+        Keen2MainForm.MainTextBox.Text &= "%patchfile $" & OffsetString & " " & FileNameString & vbCrLf & vbCrLf
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()

@@ -32,20 +32,20 @@ Public Class Keen3AboutIdDialog
         textbox_11 = textbox_11.PadRight(25)
 
         ' This appends rather than replaces, so pressing OK again adds a second block.
-        Keen3MainForm.MainTextBox.Text &= "#About ID" + ChrW(13) + ChrW(10)
+        Keen3MainForm.MainTextBox.Text &= "#About ID" + vbCrLf
         ' Addresses step by $28 (40): $1C898 - $1C870 = $28, so line k sits at $1C870 + 40*(k-1).
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C870 " + ChrW(34) + textbox_1 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C898 " + ChrW(34) + textbox_2 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C8C0 " + ChrW(34) + textbox_3 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C8E8 " + ChrW(34) + textbox_4 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C910 " + ChrW(34) + textbox_5 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C938 " + ChrW(34) + textbox_6 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C960 " + ChrW(34) + textbox_7 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C988 " + ChrW(34) + textbox_8 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C9B0 " + ChrW(34) + textbox_9 + ChrW(34) + ChrW(13) + ChrW(10)
-        Keen3MainForm.MainTextBox.Text &= "%patch $1C9D8 " + ChrW(34) + textbox_10 + ChrW(34) + ChrW(13) + ChrW(10)
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C870 " + ControlChars.Quote + textbox_1 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C898 " + ControlChars.Quote + textbox_2 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C8C0 " + ControlChars.Quote + textbox_3 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C8E8 " + ControlChars.Quote + textbox_4 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C910 " + ControlChars.Quote + textbox_5 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C938 " + ControlChars.Quote + textbox_6 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C960 " + ControlChars.Quote + textbox_7 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C988 " + ControlChars.Quote + textbox_8 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C9B0 " + ControlChars.Quote + textbox_9 + ControlChars.Quote + vbCrLf
+        Keen3MainForm.MainTextBox.Text &= "%patch $1C9D8 " + ControlChars.Quote + textbox_10 + ControlChars.Quote + vbCrLf
         ' The extra CR LF leaves a blank line before whatever is appended next.
-        Keen3MainForm.MainTextBox.Text &= "%patch $1CA00 " + ChrW(34) + textbox_11 + ChrW(34) + ChrW(13) + ChrW(10) + ChrW(13) + ChrW(10)
+        Keen3MainForm.MainTextBox.Text &= "%patch $1CA00 " + ControlChars.Quote + textbox_11 + ControlChars.Quote + vbCrLf + vbCrLf
 
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()

@@ -10,7 +10,7 @@ Public Class Keen6FileNamesDialog
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
 
         Dim AudioString As String = Me.AudioTextBox.Text
-        Dim AudiodtcString As String = Me.AudiodctTextBox.Text
+        Dim AudiodctString As String = Me.AudiodctTextBox.Text
         Dim AudiohedString As String = Me.AudiohedTextBox.Text
         Dim EGADictString As String = Me.EGADictTextBox.Text
         Dim EGAGraphString As String = Me.EGAGraphTextBox.Text
@@ -30,11 +30,11 @@ Public Class Keen6FileNamesDialog
                 End If
                 .Text = .Text + "%audio " + AudioString + Microsoft.VisualBasic.vbNewLine
             End If
-            If AudiodtcString <> String.Empty Then
-                If AudiodtcString.LastIndexOf(".") <= 0 Then
-                    AudiodtcString += ".ck6"
+            If AudiodctString <> String.Empty Then
+                If AudiodctString.LastIndexOf(".") <= 0 Then
+                    AudiodctString += ".ck6"
                 End If
-                .Text = .Text + "%audiodct " + AudiodtcString + Microsoft.VisualBasic.vbNewLine
+                .Text = .Text + "%audiodct " + AudiodctString + Microsoft.VisualBasic.vbNewLine
             End If
             If AudiohedString <> String.Empty Then
                 If AudiohedString.LastIndexOf(".") <= 0 Then
