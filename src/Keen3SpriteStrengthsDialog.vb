@@ -2,10 +2,10 @@ Public Class Keen3SpriteStrengthsDialog
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         If SpriteComboBox.SelectedItem Is Nothing Then Exit Sub
-        Dim selected As String = CType(SpriteComboBox.SelectedItem, String)
+        Dim selected As String = SpriteComboBox.SelectedItem
         ' The 1–65535 range of the up-down keeps Hex at no more than four digits, so the padding
         ' and two Remove calls always split exactly two bytes.
-        Dim value As Integer = CType(StrengthNumericUpDown.Value, Integer)
+        Dim value As Integer = StrengthNumericUpDown.Value
         Dim s1 As String = ""
         Dim s2 As String = ""
         Dim address As String = ""
@@ -44,8 +44,8 @@ Public Class Keen3SpriteStrengthsDialog
 
         ' Add result to main textbox
         My.Forms.Keen3MainForm.MainTextBox.Text = My.Forms.Keen3MainForm.MainTextBox.Text & "#" & _
-                                    selected & " strength - " & value & "" & vbCrLf
-        My.Forms.Keen3MainForm.MainTextBox.Text = My.Forms.Keen3MainForm.MainTextBox.Text & "%patch " & address & " $" & s2 & " $" & s1 & "" & vbCrLf & vbCrLf
+                                    selected & " strength - " & value & vbCrLf
+        My.Forms.Keen3MainForm.MainTextBox.Text = My.Forms.Keen3MainForm.MainTextBox.Text & "%patch " & address & " $" & s2 & " $" & s1 & vbCrLf & vbCrLf
 
         ' Set before Close so the caller of ShowDialog receives OK.
         DialogResult = Windows.Forms.DialogResult.OK
