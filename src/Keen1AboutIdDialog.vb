@@ -56,7 +56,7 @@ Public Class Keen1AboutIdDialog
 
     End Sub
 
-    ' Ceci correspond à la réponse du dialogue dans CancelButton_Click.
+    ' Ceci correspond à la réponse du dialogue dans Cancel_Button_Click.
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
         Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
